@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents pictureBox42 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArrangedRooey As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox41 As System.Windows.Forms.PictureBox
+    Private WithEvents numericInitialRooey As System.Windows.Forms.NumericUpDown
+    Private WithEvents comboBoxArrangedPreset As System.Windows.Forms.ComboBox
+    Private WithEvents label12 As System.Windows.Forms.Label
+    Private WithEvents pictureBox21 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged20 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox22 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged19 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox23 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged18 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox24 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged17 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox25 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged16 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox26 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged15 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox27 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged14 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox28 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged13 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox29 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged12 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox30 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged11 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox31 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged10 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox32 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged9 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox33 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged8 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox34 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged7 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox35 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged6 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox36 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged5 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox37 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged4 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox38 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged3 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox39 As System.Windows.Forms.PictureBox
+    Private WithEvents numericArranged2 As System.Windows.Forms.NumericUpDown
+    Private WithEvents pictureBox40 As System.Windows.Forms.PictureBox
+End Class

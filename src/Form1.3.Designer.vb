@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents numericArranged1 As NumericUpDown
+    Private WithEvents label13 As Label
+    Private WithEvents comboBoxInitialPreset As ComboBox
+    Private WithEvents label11 As Label
+    Private WithEvents pictureBox17 As PictureBox
+    Private WithEvents numericInitial20 As NumericUpDown
+    Private WithEvents pictureBox18 As PictureBox
+    Private WithEvents numericInitial19 As NumericUpDown
+    Private WithEvents pictureBox19 As PictureBox
+    Private WithEvents numericInitial18 As NumericUpDown
+    Private WithEvents pictureBox20 As PictureBox
+    Private WithEvents numericInitial17 As NumericUpDown
+    Private WithEvents pictureBox13 As PictureBox
+    Private WithEvents numericInitial16 As NumericUpDown
+    Private WithEvents pictureBox14 As PictureBox
+    Private WithEvents numericInitial15 As NumericUpDown
+    Private WithEvents pictureBox15 As PictureBox
+    Private WithEvents numericInitial14 As NumericUpDown
+    Private WithEvents pictureBox16 As PictureBox
+    Private WithEvents numericInitial13 As NumericUpDown
+    Private WithEvents pictureBox9 As PictureBox
+    Private WithEvents numericInitial12 As NumericUpDown
+    Private WithEvents pictureBox10 As PictureBox
+    Private WithEvents numericInitial11 As NumericUpDown
+    Private WithEvents pictureBox11 As PictureBox
+    Private WithEvents numericInitial10 As NumericUpDown
+    Private WithEvents pictureBox12 As PictureBox
+    Private WithEvents numericInitial9 As NumericUpDown
+    Private WithEvents pictureBox5 As PictureBox
+    Private WithEvents numericInitial8 As NumericUpDown
+    Private WithEvents pictureBox6 As PictureBox
+    Private WithEvents numericInitial7 As NumericUpDown
+    Private WithEvents pictureBox7 As PictureBox
+    Private WithEvents numericInitial6 As NumericUpDown
+    Private WithEvents pictureBox8 As PictureBox
+    Private WithEvents numericInitial5 As NumericUpDown
+    Private WithEvents pictureBox4 As PictureBox
+    Private WithEvents numericInitial4 As NumericUpDown
+    Private WithEvents pictureBox3 As PictureBox
+    Private WithEvents numericInitial3 As NumericUpDown
+    Private WithEvents pictureBox2 As PictureBox
+    Private WithEvents numericInitial2 As NumericUpDown
+    Private WithEvents labelSoftBlock As Label
+    Private WithEvents pictureBox1 As PictureBox
+    Private WithEvents label10 As Label
+    Private WithEvents numericInitial1 As NumericUpDown
+End Class
