@@ -6,10 +6,10 @@ Imports System.Media
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents comboBoxMusic, comboBoxPicture, comboBoxCurtainFire, comboBoxRest, comboBoxRule, comboBoxDensity, comboBoxPrimal As ComboBox
-    Private WithEvents pictureBoxSelected, pictureBoxMain As PictureBox
-    Private WithEvents LabelItemSum, LabelPresetItem As Label
-    Private WithEvents ComboBoxRooey, ComboBoxSkull, ComboBoxNoBomb, ComboBoxSkullAR, ComboBoxRooeyAR, ComboBoxItemFix, ComboBoxShuffle, ComboBoxMiso, ComboBoxSuddenDeath As ComboBox
+    Private WithEvents comboBoxMusic As ComboBox
+    Private WithEvents pictureBoxSelected As PictureBox
+    Private WithEvents LabelItemSum As Label
+    Private WithEvents ComboBoxRooey As ComboBox
 
 
     ''' <summary>
