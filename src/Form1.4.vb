@@ -108,78 +108,81 @@ Partial Public Class Form1
             Next
             Return
         End Try
-        Input(fileNum, lineText)
-        Input(fileNum, tempData.image)
-        Input(fileNum, lineText)
-        Dim player, row, col, itemRow, itemCol, playerIndex, y, x As Integer
-        ' An image value of -1 marks an empty slot, which gets the same defaults as an unreadable
-        ' file.
-        If tempData.image = -1 Then
-            tempData = New CStageData
-            tempData.image = 0
-            tempData.density = 1
-            For player = 0 To 3
-                tempData.playermap(player) = presetPlayerMap(player, 0)
+        Try
+            Input(fileNum, lineText)
+            Input(fileNum, tempData.image)
+            Input(fileNum, lineText)
+            Dim player, row, col, itemRow, itemCol, playerIndex, y, x As Integer
+            ' An image value of -1 marks an empty slot, which gets the same defaults as an unreadable
+            ' file.
+            If tempData.image = -1 Then
+                tempData = New CStageData
+                tempData.image = 0
+                tempData.density = 1
+                For player = 0 To 3
+                    tempData.playermap(player) = presetPlayerMap(player, 0)
+                Next
+                FileClose(fileNum)
+                Return
+            End If
+            Input(fileNum, lineText)
+            Input(fileNum, tempData.bgm)
+            Input(fileNum, lineText)
+            Input(fileNum, lineText)
+            Input(fileNum, tempData.density)
+            Input(fileNum, lineText)
+            Input(fileNum, lineText)
+            Input(fileNum, tempData.rule)
+            Input(fileNum, lineText)
+            Input(fileNum, lineText)
+            Input(fileNum, tempData.rest)
+            Input(fileNum, lineText)
+            Input(fileNum, lineText)
+            Input(fileNum, tempData.curtainfire)
+            Input(fileNum, lineText)
+            Input(fileNum, lineText)
+            For row = 0 To 7
+                Input(fileNum, lineText)
+                itemLine = lineText.Split(" "c)
+                ' Expects four space-separated values per line, because each field lands in slot
+                ' row*4+col.
+                For col = itemLine.GetLowerBound(0) To itemLine.GetUpperBound(0)
+                    tempData.item_arranged.itemnum(row * 4 + col) = CInt(Val(itemLine(col)))
+                Next
             Next
+            Input(fileNum, tempData.item_arranged.rooey)
+            Input(fileNum, lineText)
+            Input(fileNum, lineText)
+            For itemRow = 0 To 7
+                Input(fileNum, lineText)
+                itemLine = lineText.Split(" "c)
+                For itemCol = itemLine.GetLowerBound(0) To itemLine.GetUpperBound(0)
+                    tempData.item_initial.itemnum(itemRow * 4 + itemCol) = CInt(Val(itemLine(itemCol)))
+                Next
+            Next
+            Input(fileNum, tempData.item_initial.rooey)
+            Input(fileNum, lineText)
+            Input(fileNum, lineText)
+            For playerIndex = 0 To 3
+                Input(fileNum, lineText)
+                playerLine = lineText.Split(" "c)
+                tempData.playermap(playerIndex).x = CInt(Val(playerLine(0)))
+                tempData.playermap(playerIndex).y = CInt(Val(playerLine(1)))
+            Next
+            Input(fileNum, lineText)
+            Input(fileNum, lineText)
+            For y = 0 To 10
+                Input(fileNum, lineText)
+                ' The trailing space makes Split return a fourteenth, empty field, which is never read
+                ' because only fields 0 to 12 are used.
+                mapLine = lineText.Split(" "c)
+                For x = 0 To 12
+                    tempData.stagemap(x, y) = CInt(Val(mapLine(x)))
+                Next
+            Next
+        Finally
             FileClose(fileNum)
-            Return
-        End If
-        Input(fileNum, lineText)
-        Input(fileNum, tempData.bgm)
-        Input(fileNum, lineText)
-        Input(fileNum, lineText)
-        Input(fileNum, tempData.density)
-        Input(fileNum, lineText)
-        Input(fileNum, lineText)
-        Input(fileNum, tempData.rule)
-        Input(fileNum, lineText)
-        Input(fileNum, lineText)
-        Input(fileNum, tempData.rest)
-        Input(fileNum, lineText)
-        Input(fileNum, lineText)
-        Input(fileNum, tempData.curtainfire)
-        Input(fileNum, lineText)
-        Input(fileNum, lineText)
-        For row = 0 To 7
-            Input(fileNum, lineText)
-            itemLine = lineText.Split(" "c)
-            ' Expects four space-separated values per line, because each field lands in slot
-            ' row*4+col.
-            For col = itemLine.GetLowerBound(0) To itemLine.GetUpperBound(0)
-                tempData.item_arranged.itemnum(row * 4 + col) = CInt(Val(itemLine(col)))
-            Next
-        Next
-        Input(fileNum, tempData.item_arranged.rooey)
-        Input(fileNum, lineText)
-        Input(fileNum, lineText)
-        For itemRow = 0 To 7
-            Input(fileNum, lineText)
-            itemLine = lineText.Split(" "c)
-            For itemCol = itemLine.GetLowerBound(0) To itemLine.GetUpperBound(0)
-                tempData.item_initial.itemnum(itemRow * 4 + itemCol) = CInt(Val(itemLine(itemCol)))
-            Next
-        Next
-        Input(fileNum, tempData.item_initial.rooey)
-        Input(fileNum, lineText)
-        Input(fileNum, lineText)
-        For playerIndex = 0 To 3
-            Input(fileNum, lineText)
-            playerLine = lineText.Split(" "c)
-            tempData.playermap(playerIndex).x = CInt(Val(playerLine(0)))
-            tempData.playermap(playerIndex).y = CInt(Val(playerLine(1)))
-        Next
-        Input(fileNum, lineText)
-        Input(fileNum, lineText)
-        For y = 0 To 10
-            Input(fileNum, lineText)
-            ' The trailing space makes Split return a fourteenth, empty field, which is never read
-            ' because only fields 0 to 12 are used.
-            mapLine = lineText.Split(" "c)
-            For x = 0 To 12
-                tempData.stagemap(x, y) = CInt(Val(mapLine(x)))
-            Next
-        Next
-        FileClose(fileNum)
+        End Try
     End Sub
 
     ''' <summary>

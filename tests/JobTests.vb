@@ -205,6 +205,12 @@ Public Class JobTests
             editor.Field("buttonReload").PerformClick()
             Assert.Equal(0, editor.Data.stagemap(1, 1))
             Assert.False(CBool(editor.Field("modified")))
+            File.WriteAllText(editor.StageFile(1), "<IMAGE>" & vbLf & "2" & vbLf & vbLf & "<BGM>" & vbLf)
+            Assert.ThrowsAny(Of Exception)(Sub() editor.Field("buttonReload").PerformClick())
+            editor.Field("comboBoxField").SelectedIndex = 14
+            editor.Field("buttonSave").PerformClick()
+            Assert.Equal(2, editor.Messages.Count)
+            Assert.StartsWith("<IMAGE>" & vbCrLf & "2" & vbCrLf, File.ReadAllText(editor.StageFile(1)))
         End Using
     End Sub
 
