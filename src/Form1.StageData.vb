@@ -20,7 +20,7 @@ Partial Public Class Form1
     Public Sub WriteStageDataFromTemp(ByVal index As Integer)
         Dim fileNum As Integer = FreeFile()
         Try
-            FileOpen(fileNum, "map\edit" & Integer.Parse(CStr(index)) & ".dat", OpenMode.Output)
+            FileOpen(fileNum, "map\edit" & index & ".dat", OpenMode.Output)
         Catch ex As System.IO.IOException
             MessageBox.Show("エディットステージファイル" & index.ToString & "に書き込めません。", "Stage Editor", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Nothing is written and the existing file is left as it was.
@@ -95,7 +95,7 @@ Partial Public Class Form1
         Dim mapLine(), playerLine(), itemLine() As String
         Dim i As Integer
         Try
-            FileOpen(fileNum, "map\edit" & Integer.Parse(CStr(index)) & ".dat", OpenMode.Input)
+            FileOpen(fileNum, "map\edit" & index & ".dat", OpenMode.Input)
         Catch ex As System.IO.IOException
             MessageBox.Show("エディットステージファイル" & index.ToString & "を開けません。", "Stage Editor", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' On an open failure the stage falls back to defaults: picture 0, density 1, and the
@@ -295,7 +295,7 @@ Partial Public Class Form1
         Next
         ' Int truncates the scaled count. For example, 40 cells at a ratio of 0.5 gives 20.
         labelSoftBlock.Text = CStr(Int(softCount * densityRatio(tempData.density)))
-        LabelPresetItem.Text = CStr(Int(presetCount))
+        LabelPresetItem.Text = CStr(presetCount)
         ' The item total turns red when it exceeds the preset items plus the estimated soft
         ' blocks. All three labels must hold integer text for Parse.
         If Integer.Parse(LabelItemSum.Text) > Integer.Parse(LabelPresetItem.Text) + Integer.Parse(labelSoftBlock.Text) Then
