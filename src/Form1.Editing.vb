@@ -189,23 +189,23 @@ Private Function CheckEnableStage() As Boolean
             ' branch. A straight or bent run has at most 2; rail on the left, right and above
             ' gives 3 and is refused.
             If tempData.stagemap(i, j) = 8 _
-            Or CheckForSoftBlock(i, j, 14) Then
+            Or CheckMapTip(i, j, 14) Then
                 railFlag = True
                 result = 0
-                If CheckForSoftBlock(i - 1, j, 8) _
-                Or CheckForSoftBlock(i - 1, j, 14) Then
+                If CheckMapTip(i - 1, j, 8) _
+                Or CheckMapTip(i - 1, j, 14) Then
                     result += 1
                 End If
-                If CheckForSoftBlock(i + 1, j, 8) _
-                Or CheckForSoftBlock(i + 1, j, 14) Then
+                If CheckMapTip(i + 1, j, 8) _
+                Or CheckMapTip(i + 1, j, 14) Then
                     result += 1
                 End If
-                If CheckForSoftBlock(i, j - 1, 8) _
-                Or CheckForSoftBlock(i, j - 1, 14) Then
+                If CheckMapTip(i, j - 1, 8) _
+                Or CheckMapTip(i, j - 1, 14) Then
                     result += 1
                 End If
-                If CheckForSoftBlock(i, j + 1, 8) _
-                Or CheckForSoftBlock(i, j + 1, 14) Then
+                If CheckMapTip(i, j + 1, 8) _
+                Or CheckMapTip(i, j + 1, 14) Then
                     result += 1
                 End If
                 If result >= 3 Then

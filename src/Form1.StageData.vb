@@ -252,7 +252,7 @@ Partial Public Class Form1
     ''' Out-of-range coordinates return False. The bounds test is a separate If because VB's And
     ''' evaluates both sides and would otherwise index outside the map.
     ''' </summary>
-    Private Function CheckForSoftBlock(ByVal x As Integer, ByVal y As Integer, ByVal maptip As Integer) As Boolean
+    Private Function CheckMapTip(ByVal x As Integer, ByVal y As Integer, ByVal maptip As Integer) As Boolean
         If x >= 0 And x <= 12 And y >= 0 And y <= 10 Then
             If tempData.stagemap(x, y) = maptip Then
                 Return True
@@ -276,7 +276,7 @@ Partial Public Class Form1
                 If tempData.stagemap(x, y) = 2 Or tempData.stagemap(x, y) = 5 Or tempData.stagemap(x, y) = 6 Or tempData.stagemap(x, y) = 15 Or tempData.stagemap(x, y) = 16 Or tempData.stagemap(x, y) = 14 Or tempData.stagemap(x, y) = 21 Then
                 ElseIf tempData.stagemap(x, y) = 22 Then
                     presetCount += 1
-                ElseIf CheckForSoftBlock(x - 1, y - 1, 16) Or CheckForSoftBlock(x, y - 1, 16) Or CheckForSoftBlock(x + 1, y - 1, 16) Or CheckForSoftBlock(x - 1, y, 16) Or CheckForSoftBlock(x + 1, y, 16) Or CheckForSoftBlock(x - 1, y + 1, 16) Or CheckForSoftBlock(x, y + 1, 16) Or CheckForSoftBlock(x + 1, y + 1, 16) Then
+                ElseIf CheckMapTip(x - 1, y - 1, 16) Or CheckMapTip(x, y - 1, 16) Or CheckMapTip(x + 1, y - 1, 16) Or CheckMapTip(x - 1, y, 16) Or CheckMapTip(x + 1, y, 16) Or CheckMapTip(x - 1, y + 1, 16) Or CheckMapTip(x, y + 1, 16) Or CheckMapTip(x + 1, y + 1, 16) Then
                 Else
                     nearPlayer = False
                     For player As Integer = 0 To 3
